@@ -12,6 +12,7 @@ Namespace My
             On Error GoTo ErrHandle
             Dim xC As String
             InitGlobal("", App.Path)
+            Demo = (getIni("Demo") = "Y")
 
             If Demo Then
                 CookingOrders.Add("Table01-2")
