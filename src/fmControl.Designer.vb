@@ -560,7 +560,7 @@ Partial Class fmControl
         Me.Controls.Add(Me.pnCooking)
         Me.Controls.Add(Me.pnlBottom)
         Me.Font = New System.Drawing.Font("新細明體", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Sizable
         Me.MaximizeBox = False
         Me.Name = "fmControl"
         Me.ShowIcon = False
