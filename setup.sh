@@ -6,7 +6,7 @@ cd "$(dirname "$0")"
 db=${1:-acds_test}
 apt-get update -qq
 DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-complete xvfb postgresql >/dev/null
-pg_ctlcluster 15 main start 2>/dev/null || true
+pg_ctlcluster 15 main start >/dev/null 2>&1 || true
 until pg_isready -q -h localhost; do sleep 1; done
 su postgres -c "createuser acds" 2>/dev/null || true
 su postgres -c "psql -qc \"ALTER ROLE acds PASSWORD 'acds'\""

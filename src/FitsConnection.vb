@@ -19,7 +19,7 @@ Public Class FitsConnection
         Try
             mConn = New Npgsql.NpgsqlConnection(psConnectString)
             mConn.Open()
-        Catch ex As Exception
+        Catch
             mConn = Nothing
         End Try
     End Sub

@@ -4,11 +4,18 @@
 Public Class JobTests
     Inherits TestDb
 
-    <Fact>
-    Public Sub ControlShowsEachColumnFromOrderH()
+    ''' <summary>
+    ''' A1 cooking, B1 ready, C1 collected.
+    ''' </summary>
+    Private Sub AddOneOfEach()
         AddOrder("A1")
         AddOrder("B1", "可取餐")
         AddOrder("C1", "已取餐")
+    End Sub
+
+    <Fact>
+    Public Sub ControlShowsEachColumnFromOrderH()
+        AddOneOfEach()
         Using xForm As New fmControl
             xForm.Show()
             Tick(xForm.Timer1)
@@ -20,9 +27,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub ControlTapMovesOrderOn()
-        AddOrder("A1")
-        AddOrder("B1", "可取餐")
-        AddOrder("C1", "已取餐")
+        AddOneOfEach()
         Using xForm As New fmControl
             xForm.Show()
             Tick(xForm.Timer1)
@@ -37,9 +42,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub DisplayShowsCookingAndReady()
-        AddOrder("A1")
-        AddOrder("B1", "可取餐")
-        AddOrder("C1", "已取餐")
+        AddOneOfEach()
         Using xForm As New fmDisplay
             xForm.Show()
             Tick(xForm.Timer1)
