@@ -41,7 +41,7 @@ Public Class FitsConnection
                 Execute = New FitsRS(xReader)
                 piRecAffected = xReader.RecordsAffected
             End Using
-        Catch ex As Exception
+        Catch
             ErrorProc("FitsConnection.Execute")
             Execute = New FitsRS(Nothing)
         End Try
