@@ -1,7 +1,7 @@
 Option Compare Text
 
 Public Class fmControl
-    Private Const Status_Readly As String = "可取餐"
+    Private Const Status_Ready As String = "可取餐"
     Private Const Status_Cooking As String = ""
     Private Const Status_Take As String = "已取餐"
     Private mCookingButtonList As New List(Of Control)
@@ -81,7 +81,7 @@ ErrorHandler:
 
         Dim mButton As Button = TryCast(sender, Button)
 
-        ' Ready and Take buttons carry Tags equal to Status_Readly and Status_Take in the
+        ' Ready and Take buttons carry Tags equal to Status_Ready and Status_Take in the
         ' designer. Cooking buttons have no Tag, so they fall to Case Else.
         Dim mState As String = mButton.Tag
         Dim mUpdStatus As String
@@ -92,19 +92,19 @@ ErrorHandler:
         ' to ready.
         Select Case mState
             Case Status_Take
-                mUpdStatus = Status_Readly
+                mUpdStatus = Status_Ready
                 If My.Application.Demo Then
                     My.Application.ReadyOrders.Add(mOrderPid)
                     My.Application.TakeOrders.Remove(mOrderPid)
                 End If
-            Case Status_Readly
+            Case Status_Ready
                 mUpdStatus = Status_Take
                 If My.Application.Demo Then
                     My.Application.TakeOrders.Add(mOrderPid)
                     My.Application.ReadyOrders.Remove(mOrderPid)
                 End If
             Case Else
-                mUpdStatus = Status_Readly
+                mUpdStatus = Status_Ready
                 If My.Application.Demo Then
                     My.Application.ReadyOrders.Add(mOrderPid)
                     My.Application.CookingOrders.Remove(mOrderPid)
