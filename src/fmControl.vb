@@ -67,9 +67,9 @@ ErrorHandler:
     End Sub
 
     Sub LinkEvent(pList As List(Of Control))
-        Dim mButtion As Control
-        For Each mButtion In pList
-            AddHandler mButtion.Click, AddressOf cmdButton_Click
+        Dim mButton As Control
+        For Each mButton In pList
+            AddHandler mButton.Click, AddressOf cmdButton_Click
         Next
     End Sub
 
