@@ -126,7 +126,7 @@ Public Class FitsRS
                 Next
             End Using
             Return True
-        Catch ex As Exception
+        Catch
             ErrorProc("FitsRS.WriteToFile")
             Return False
         End Try
